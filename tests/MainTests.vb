@@ -56,6 +56,9 @@ Public Class MainTests
         Assert.True(MainForm.IsDisposed)
         Assert.True(SettingsForm.IsDisposed)
         Assert.Equal(0, Application.OpenForms.Count)
+        ' The message loop takes the quit message that Exit leaves; here DoEvents does, so that
+        ' later message boxes are not ended by it.
+        Application.DoEvents()
     End Sub
 
 End Class
