@@ -96,24 +96,23 @@ Public Module StandIn
                 ElseIf Not Positive(Value(Request, "Quantity"), Quantity) Then
                     Return "Quantity is not a positive number: " & Value(Request, "Quantity")
                 Else
-                    Line.@Received = XmlConvert.ToString(Number(Line.@Received) + Quantity)
-                    Item.@Count = XmlConvert.ToString(Number(Item.@Count) + Quantity)
+                    Add(Line, "Received", Quantity)
+                    Add(Item, "Count", Quantity)
                 End If
             Case "ShippingPostShipment"
                 If Order Is Nothing Then Return "Unknown " & OrderName
                 ' Every line is checked before any is posted.
-                For Each Entry In Lines.Split("|"c)
-                    Dim Parts = Entry.Split(","c)
-                    If Find(Order, "Line", Parts(0)) Is Nothing Then Return "Line " & Parts(0) & " is not on " & OrderName
-                    If Parts.Length <> 2 OrElse Not Positive(Parts(1), Quantity) Then Return "Quantity is not a positive number: " & Entry
-                Next
+                Dim Posts As New List(Of KeyValuePair(Of XElement, Double))
                 For Each Entry In Lines.Split("|"c)
                     Dim Parts = Entry.Split(","c)
                     Dim Line = Find(Order, "Line", Parts(0))
-                    Quantity = Double.Parse(Parts(1), CultureInfo.InvariantCulture)
-                    Line.@Shipped = XmlConvert.ToString(Number(Line.@Shipped) + Quantity)
-                    Dim Shipped = Find(Data, "Item", Line.@Item)
-                    Shipped.@Count = XmlConvert.ToString(Number(Shipped.@Count) - Quantity)
+                    If Line Is Nothing Then Return "Line " & Parts(0) & " is not on " & OrderName
+                    If Parts.Length <> 2 OrElse Not Positive(Parts(1), Quantity) Then Return "Quantity is not a positive number: " & Entry
+                    Posts.Add(New KeyValuePair(Of XElement, Double)(Line, Quantity))
+                Next
+                For Each Post In Posts
+                    Add(Post.Key, "Shipped", Post.Value)
+                    Add(Find(Data, "Item", Post.Key.@Item), "Count", -Post.Value)
                 Next
             Case "ItemTransfer"
                 Dim Source = Find(Data, "Item", Value(Request, "SourceItemNumber"))
@@ -121,13 +120,13 @@ Public Module StandIn
                 If Source Is Nothing Then Return "Unknown item " & Value(Request, "SourceItemNumber")
                 If Destination Is Nothing Then Return "Unknown item " & Value(Request, "DestinationItemNumber")
                 If Not Positive(Value(Request, "Quantity"), Quantity) Then Return "Quantity is not a positive number: " & Value(Request, "Quantity")
-                Source.@Count = XmlConvert.ToString(Number(Source.@Count) - Quantity)
-                Destination.@Count = XmlConvert.ToString(Number(Destination.@Count) + Quantity)
+                Add(Source, "Count", -Quantity)
+                Add(Destination, "Count", Quantity)
             Case "ItemToProject"
                 If Item Is Nothing Then Return "Unknown item " & ItemNumber
                 If Find(Data, "Project", Value(Request, "ProjectNumber")) Is Nothing Then Return "Unknown project " & Value(Request, "ProjectNumber")
                 If Not Positive(Value(Request, "Quantity"), Quantity) Then Return "Quantity is not a positive number: " & Value(Request, "Quantity")
-                Item.@Count = XmlConvert.ToString(Number(Item.@Count) - Quantity)
+                Add(Item, "Count", -Quantity)
             Case Else
                 Return "Unknown operation " & Operation
         End Select
@@ -143,9 +142,13 @@ Public Module StandIn
         Return If(Element Is Nothing, "", Element.Value)
     End Function
 
-    Private Function Number(ByVal Text As String) As Double
-        Return If(String.IsNullOrEmpty(Text), 0, XmlConvert.ToDouble(Text))
-    End Function
+    ''' <summary>
+    ''' Adds Quantity to the element's numeric attribute; a missing attribute counts as 0.
+    ''' </summary>
+    Private Sub Add(ByVal Element As XElement, ByVal Name As String, ByVal Quantity As Double)
+        Dim Text = CStr(Element.Attribute(Name))
+        Element.SetAttributeValue(Name, XmlConvert.ToString(If(String.IsNullOrEmpty(Text), 0, XmlConvert.ToDouble(Text)) + Quantity))
+    End Sub
 
     Private Function Positive(ByVal Text As String, ByRef Quantity As Double) As Boolean
         Return Double.TryParse(Text, NumberStyles.Float, CultureInfo.InvariantCulture, Quantity) AndAlso Quantity > 0
