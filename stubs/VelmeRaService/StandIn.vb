@@ -44,7 +44,9 @@ Public Module StandIn
                 Console.WriteLine(Name & " " & String.Join(" ", From Input In Operation.Descendants() Where Not Input.HasElements AndAlso Input.Name.LocalName <> "Password" Select Input.Name.LocalName & "=" & Input.Value) & " -> " & If(ErrorDesc, "Success"))
                 Context.Response.ContentType = "text/xml; charset=utf-8"
                 Dim Reply As New XDocument(New XElement(Soap + "Envelope", New XAttribute(XNamespace.Xmlns + "soap", Soap), New XElement(Soap + "Body", New XElement(VelmeRa + (Name & "Response"), Result))))
-                Reply.Save(Context.Response.OutputStream)
+                Dim Bytes = Text.Encoding.UTF8.GetBytes(Reply.ToString())
+                Context.Response.ContentLength64 = Bytes.Length
+                Context.Response.OutputStream.Write(Bytes, 0, Bytes.Length)
             Catch ex As Exception
                 Console.WriteLine("Bad request: " & ex.Message)
                 Context.Response.StatusCode = 400
