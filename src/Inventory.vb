@@ -4,6 +4,7 @@ Public Class Inventory
     Public Username As String
     Public Password As String
     Public CurrentCount As Double
+    Public CurrentItem As String
 
     Function KeyAscii(ByVal UserKeyArgument As KeyPressEventArgs) As Integer
 
@@ -52,9 +53,10 @@ Public Class Inventory
                 textboxItemNumber.Focus()
             Else
                 strDescription = myItemResponse.ItemDescription
-                ' CurrentCount is set only here, by a successful lookup, and is the base for an
-                ' additive save.
+                ' CurrentCount is set only here, by a successful lookup of CurrentItem, and is the
+                ' base for an additive save of that item.
                 CurrentCount = myItemResponse.CurrentCount
+                CurrentItem = textboxItemNumber.Text
                 textboxQuantity.Focus()
                 ' Quantity defaults to 1 and is selected, so typing a number replaces it.
                 textboxQuantity.Text = "1"
@@ -82,7 +84,7 @@ Public Class Inventory
         End If
 
         'Check we have something to save
-        If Len(textboxQuantity.Text) = 0 Then
+        If Not IsNumeric(textboxQuantity.Text) Then
             MsgBox("Quantity Not Entered")
             textboxQuantity.Focus()
             Exit Sub
@@ -94,7 +96,13 @@ Public Class Inventory
             myRequest.NewCount = Convert.ToDouble(textboxQuantity.Text)
         Else
             ' Without Replace Count, the entered quantity is added to the count from the last
-            ' successful lookup, e.g. current 12 plus entered 3 saves 15.
+            ' successful lookup, e.g. current 12 plus entered 3 saves 15. An item that was not
+            ' looked up since the last save has no count to add to.
+            If textboxItemNumber.Text <> CurrentItem Then
+                MsgBox("Item Not Selected")
+                textboxItemNumber.Focus()
+                Exit Sub
+            End If
             myRequest.NewCount = Me.CurrentCount + Convert.ToDouble(textboxQuantity.Text)
         End If
 
@@ -115,6 +123,7 @@ Public Class Inventory
             textboxItemNumber.Text = ""
             textboxItemNumber.Focus()
             textboxQuantity.Text = "1"
+            CurrentItem = ""
 
         Catch ex As Exception
             MsgBox("Communication Error")

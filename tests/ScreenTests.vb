@@ -53,10 +53,19 @@ Public Class ScreenTests
 
         Screen.textboxItemNumber.Text = "N300"
         PressEnter(Screen.textboxItemNumber)
-        Screen.textboxQuantity.Text = "4"
+        Screen.textboxQuantity.Text = "four"
         Screen.checkboxReplace.Checked = False
+        Assert.Equal("Quantity Not Entered", Answer(AddressOf Screen.buttonSave.PerformClick))
+        Screen.textboxQuantity.Text = "4"
         Assert.Equal("Count Updated", Answer(AddressOf Screen.buttonSave.PerformClick))
         Assert.Equal(29, CountOf("N300"))
+
+        ' An item typed without Enter has no looked-up count to add to.
+        Dim Gears = CountOf("G400")
+        Screen.textboxItemNumber.Text = "G400"
+        Screen.textboxQuantity.Text = "3"
+        Assert.Equal("Item Not Selected", Answer(AddressOf Screen.buttonSave.PerformClick))
+        Assert.Equal(Gears, CountOf("G400"))
     End Sub
 
     <Fact>
