@@ -157,8 +157,8 @@ Public Class ItemToProject
             axVelmeRaService.Url = WebServiceURL
         End If
 
-        'Check if quantity has been entered.
-        If Len(textboxQuantity.Text) = 0 Then
+        'Check if a numeric quantity has been entered.
+        If Not IsNumeric(textboxQuantity.Text) Then
             MsgBox("Quantity Not Entered")
             textboxQuantity.Focus()
             Exit Sub

@@ -116,15 +116,15 @@ Public Class ItemTransfer
 
         If WebServiceURL.Length > 0 Then d.Url = WebServiceURL
 
-        If Len(textboxQuantity.Text) = 0 Then
+        If Not IsNumeric(textboxQuantity.Text) Then
             MsgBox("Quantity Not Entered")
             textboxQuantity.Focus()
             Exit Sub
         End If
         d_req.SourceItemNumber = textboxItemNumber.Text
         d_req.DestinationItemNumber = textboxDestinationItem.Text
-        ' CDbl runs before the Try, so text that is not a number (for example "abc") is never
-        ' reported as "Communication Error".
+        ' CDbl runs before the Try; text that is not a number (for example "abc") was stopped
+        ' above as "Quantity Not Entered", never reported as "Communication Error".
         d_req.Quantity = CDbl(textboxQuantity.Text)
         d_req.Username = Username
         d_req.Password = Password

@@ -77,6 +77,8 @@ Public Class ScreenTests
         Screen.buttonSelect.PerformClick()
         Screen.textboxDestinationItem.Text = "N300"
         Screen.buttonDestination.PerformClick()
+        Screen.textboxQuantity.Text = "five"
+        Assert.Equal("Quantity Not Entered", Answer(AddressOf Screen.buttonTransfer.PerformClick))
         Screen.textboxQuantity.Text = "5"
 
         Assert.Equal("Transfer Complete", Answer(AddressOf Screen.buttonTransfer.PerformClick))
@@ -93,6 +95,8 @@ Public Class ScreenTests
         Screen.buttonSelect.PerformClick()
         Screen.textboxProject.Text = "P20"
         Screen.buttonProject.PerformClick()
+        Screen.textboxQuantity.Text = "seven"
+        Assert.Equal("Quantity Not Entered", Answer(AddressOf Screen.buttonTransfer.PerformClick))
         Screen.textboxQuantity.Text = "7"
 
         Assert.Equal("Transfer Complete", Answer(AddressOf Screen.buttonTransfer.PerformClick))
