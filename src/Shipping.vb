@@ -199,6 +199,10 @@ Public Class Shipping
         If WebServiceURL.Length > 0 Then
             proxy.Url = WebServiceURL
         End If
+        If ShipCount = 450 Then
+            MsgBox("Shipment Full")
+            Exit Sub
+        End If
         req.SalesOrder = textboxSONumber.Text
         req.ItemNumber = textboxItemNumber.Text
         req.Username = Username '****Set the username for authority validation in the request object

@@ -23,6 +23,19 @@ Public Class ScreenTests
         Assert.Equal(Widgets - 2, CountOf("W100"))
         Assert.Equal(Bolts - 3, CountOf("B200"))
         Assert.Equal("SO Not Selected", Screen.labelCustomer.Text)
+
+        ' A shipment holds 450 lines; the next scan is refused and the lines are kept.
+        Screen.textboxSONumber.Text = "SO2001"
+        Screen.buttonSelect.PerformClick()
+        For Line = 1 To 450
+            Screen.textboxItemNumber.Text = "W100"
+            Screen.buttonShip.PerformClick()
+        Next
+        Screen.textboxItemNumber.Text = "W100"
+        Assert.Equal("Shipment Full", Answer(AddressOf Screen.buttonShip.PerformClick))
+        Assert.Equal("450 Items Shipped", Screen.labelShipCount.Text)
+        Answer(AddressOf Screen.buttonNewOrder.PerformClick)
+        Assert.Equal(0, Screen.ShipCount)
     End Sub
 
     <Fact>
