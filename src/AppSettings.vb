@@ -29,7 +29,7 @@ Public Class AppSettings
             While sr.Peek() >= 0
                 inputLine = sr.ReadLine()
                 inStrPos = InStr(inputLine, "=")
-                ConfigSettings.Add(Mid(inputLine, 1, inStrPos - 1), Mid(inputLine, inStrPos + 1, inputLine.Length))
+                If inStrPos > 0 Then ConfigSettings.Add(Mid(inputLine, 1, inStrPos - 1), Mid(inputLine, inStrPos + 1, inputLine.Length))
             End While
             sr.Close()
         End Using
