@@ -26,7 +26,7 @@ Partial Class Main
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.EXitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.buttonShipping = New System.Windows.Forms.Button
         Me.buttonReceiving = New System.Windows.Forms.Button
         Me.buttonCount = New System.Windows.Forms.Button
@@ -46,7 +46,7 @@ Partial Class Main
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SettingsToolStripMenuItem, Me.EXitToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SettingsToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.FileToolStripMenuItem.Text = "&File"
@@ -57,11 +57,11 @@ Partial Class Main
         Me.SettingsToolStripMenuItem.Size = New System.Drawing.Size(116, 22)
         Me.SettingsToolStripMenuItem.Text = "&Settings"
         '
-        'EXitToolStripMenuItem
+        'ExitToolStripMenuItem
         '
-        Me.EXitToolStripMenuItem.Name = "EXitToolStripMenuItem"
-        Me.EXitToolStripMenuItem.Size = New System.Drawing.Size(116, 22)
-        Me.EXitToolStripMenuItem.Text = "E&xit"
+        Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
+        Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(116, 22)
+        Me.ExitToolStripMenuItem.Text = "E&xit"
         '
         'buttonShipping
         '
@@ -138,7 +138,7 @@ Partial Class Main
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EXitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents buttonShipping As System.Windows.Forms.Button
     Friend WithEvents buttonReceiving As System.Windows.Forms.Button
     Friend WithEvents buttonCount As System.Windows.Forms.Button

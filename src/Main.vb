@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class Main
 
-    Private Sub EXitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EXitToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         ' Application.Exit closes every open form, including any screen opened from this menu.
         Application.Exit()
     End Sub
@@ -30,7 +30,7 @@ Public Class Main
         Dim AccessRequest As New com.renlelio.www.AccessRequest
         Dim AccessResponse As New com.renlelio.www.AccessResponse
         Dim ShipLineCounter As Integer
-        Dim bAppSettingsAvailable As Boolean = False
+        Dim bAccessGranted As Boolean = False
 
         AppSettings.GetSettings()
         Dim WebServiceURL As String = AppSettings.GetVelmeRaServiceURL()
@@ -47,14 +47,14 @@ Public Class Main
         ' failed call, a malformed URL, or an error while preparing the screen.
         Try
             AccessResponse = VelmeRaService.ShippingAccess(AccessRequest)
-            ' A refused check shows the service's own text and leaves bAppSettingsAvailable False,
+            ' A refused check shows the service's own text and leaves bAccessGranted False,
             ' so the screen is not opened.
             If AccessResponse.Success = False Then
                 MsgBox(AccessResponse.ErrorDesc)
 
             Else
                 'Validation Passed
-                bAppSettingsAvailable = True
+                bAccessGranted = True
             End If
 
             ' This copies the stored setting, not the proxy's effective URL, so an empty setting
@@ -67,7 +67,7 @@ Public Class Main
 
             ' Shipping is the form's default instance, so values from an earlier session survive
             ' closing and reopening. Every field and flag is reset here to start a new order.
-            If bAppSettingsAvailable = True Then
+            If bAccessGranted = True Then
                 Shipping.textboxSONumber.Enabled = True
                 Shipping.textboxSONumber.Focus()
                 Shipping.textboxSONumber.Text = ""
@@ -108,7 +108,7 @@ Public Class Main
         Dim VelmeRaService As New com.renlelio.www.VelmeRaService
         Dim AccessRequest As New com.renlelio.www.AccessRequest
         Dim AccessResponse As New com.renlelio.www.AccessResponse
-        Dim bAppSettingsAvailable As Boolean = False
+        Dim bAccessGranted As Boolean = False
 
         AppSettings.GetSettings()
         Dim WebServiceURL As String = AppSettings.GetVelmeRaServiceURL()
@@ -126,7 +126,7 @@ Public Class Main
 
             Else
                 'Validation Passed
-                bAppSettingsAvailable = True
+                bAccessGranted = True
             End If
             ' Unlike Shipping, this passes the address read above. It is the same stored value,
             ' empty or not.
@@ -138,7 +138,7 @@ Public Class Main
 
             ' Receiving is a default instance, so the PO, item and quantity fields are reset
             ' before each session. Item entry stays disabled until a PO is selected.
-            If bAppSettingsAvailable = True Then
+            If bAccessGranted = True Then
                 Receiving.textboxPONumber.Enabled = True
                 Receiving.textboxPONumber.Focus()
                 Receiving.textboxPONumber.Text = ""
@@ -166,7 +166,7 @@ Public Class Main
         Dim VelmeRaService As New com.renlelio.www.VelmeRaService
         Dim AccessRequest As New com.renlelio.www.AccessRequest
         Dim AccessResponse As New com.renlelio.www.AccessResponse
-        Dim bAppSettingsAvailable As Boolean = False
+        Dim bAccessGranted As Boolean = False
 
         AppSettings.GetSettings()
         Dim WebServiceURL As String = AppSettings.GetVelmeRaServiceURL()
@@ -184,7 +184,7 @@ Public Class Main
 
             Else
                 'Validation Passed
-                bAppSettingsAvailable = True
+                bAccessGranted = True
             End If
 
             Inventory.WebServiceURL = WebServiceURL
@@ -195,7 +195,7 @@ Public Class Main
 
             ' The count screen opens with quantity 1 and replace unchecked, so each scan adds one
             ' unless the user changes it.
-            If bAppSettingsAvailable = True Then
+            If bAccessGranted = True Then
                 Inventory.textboxItemNumber.Focus()
                 Inventory.textboxItemNumber.Text = ""
                 Inventory.textboxQuantity.Text = "1"
@@ -214,7 +214,7 @@ Public Class Main
         Dim VelmeRaService As New com.renlelio.www.VelmeRaService
         Dim AccessRequest As New com.renlelio.www.AccessRequest
         Dim AccessResponse As New com.renlelio.www.AccessResponse
-        Dim bAppSettingsAvailable As Boolean = False
+        Dim bAccessGranted As Boolean = False
 
         AppSettings.GetSettings()
         Dim WebServiceURL As String = AppSettings.GetVelmeRaServiceURL()
@@ -232,7 +232,7 @@ Public Class Main
 
             Else
                 'Validation Passed
-                bAppSettingsAvailable = True
+                bAccessGranted = True
             End If
 
             ItemTransfer.WebServiceURL = WebServiceURL
@@ -243,7 +243,7 @@ Public Class Main
 
             ' Destination and quantity stay disabled until an item number is entered on the
             ' transfer screen.
-            If bAppSettingsAvailable = True Then
+            If bAccessGranted = True Then
                 ItemTransfer.textboxItemNumber.Focus()
                 ItemTransfer.textboxItemNumber.Text = ""
                 ItemTransfer.textboxDestinationItem.Text = ""
@@ -264,7 +264,7 @@ Public Class Main
         Dim VelmeRaService As New com.renlelio.www.VelmeRaService
         Dim AccessRequest As New com.renlelio.www.AccessRequest
         Dim AccessResponse As New com.renlelio.www.AccessResponse
-        Dim bAppSettingsAvailable As Boolean = False
+        Dim bAccessGranted As Boolean = False
 
         AppSettings.GetSettings()
         Dim WebServiceURL As String = AppSettings.GetVelmeRaServiceURL()
@@ -282,7 +282,7 @@ Public Class Main
 
             Else
                 'Validation Passed
-                bAppSettingsAvailable = True
+                bAccessGranted = True
             End If
 
             ItemToProject.WebServiceURL = WebServiceURL
@@ -293,7 +293,7 @@ Public Class Main
 
             ' Project and quantity stay disabled until an item number is entered. Quantity starts
             ' at 1.
-            If bAppSettingsAvailable = True Then
+            If bAccessGranted = True Then
                 ItemToProject.textboxItemNumber.Focus()
                 ItemToProject.textboxItemNumber.Text = ""
                 ItemToProject.textboxProject.Text = ""

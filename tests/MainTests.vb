@@ -9,7 +9,7 @@ Public Class MainTests
         Assert.True(MainForm.Visible)
         Assert.Equal("VelmeRa For PC", MainForm.Text)
         Assert.Equal("&Settings", MainForm.SettingsToolStripMenuItem.Text)
-        Assert.Equal("E&xit", MainForm.EXitToolStripMenuItem.Text)
+        Assert.Equal("E&xit", MainForm.ExitToolStripMenuItem.Text)
         Dim Buttons = {MainForm.buttonShipping, MainForm.buttonReceiving, MainForm.buttonCount, MainForm.buttonTransfer, MainForm.buttonToProject}
         Assert.All(Buttons, Sub(b) Assert.True(b.Visible And b.Enabled))
         Assert.Equal({"&Shipping", "&Receiving", "&Count", "&Transfer", "To &Project"}, Array.ConvertAll(Buttons, Function(b) b.Text))
@@ -52,7 +52,7 @@ Public Class MainTests
         Dim SettingsForm = TelteFen.My.MyProject.Forms.Settings
         Assert.True(SettingsForm.Visible)
 
-        MainForm.EXitToolStripMenuItem.PerformClick()
+        MainForm.ExitToolStripMenuItem.PerformClick()
         Assert.True(MainForm.IsDisposed)
         Assert.True(SettingsForm.IsDisposed)
         Assert.Equal(0, Application.OpenForms.Count)
