@@ -15,27 +15,25 @@ Public Class ItemTransfer
     End Sub
 
     Private Sub ValidateSourceItemNumber()
-        Dim d As New com.renlelio.www.VelmeRaService
-        Dim d_req As New com.renlelio.www.ItemRequest
-        Dim d_res As New com.renlelio.www.ItemResponse
-        Dim ItemDescription As String
+        Dim velmeRaService As New com.renlelio.www.VelmeRaService
+        Dim itemRequest As New com.renlelio.www.ItemRequest
+        Dim itemResponse As New com.renlelio.www.ItemResponse
 
         ' An empty URL keeps the proxy's default address. This runs outside the Try, so
         ' WebServiceURL must be set, at least to "", before any lookup or transfer.
-        If WebServiceURL.Length > 0 Then d.Url = WebServiceURL
+        If WebServiceURL.Length > 0 Then velmeRaService.Url = WebServiceURL
 
-        d_req.ItemNumber = textboxItemNumber.Text
-        d_req.Username = Username
-        d_req.Password = Password
+        itemRequest.ItemNumber = textboxItemNumber.Text
+        itemRequest.Username = Username
+        itemRequest.Password = Password
         Try
-            d_res = d.GetItem(d_req)
-            If d_res.Success = False Then
+            itemResponse = velmeRaService.GetItem(itemRequest)
+            If itemResponse.Success = False Then
                 Beep()
-                MsgBox(d_res.ErrorDesc)
+                MsgBox(itemResponse.ErrorDesc)
                 textboxItemNumber.Text = ""
                 textboxItemNumber.Focus()
             Else
-                ItemDescription = d_res.ItemDescription
                 ' The destination box is enabled only after the source item checks out, which
                 ' keeps the steps in order.
                 textboxDestinationItem.Enabled = True
@@ -69,25 +67,23 @@ Public Class ItemTransfer
     End Sub
 
     Private Sub ValidateDestinationItemNumber()
-        Dim d As New com.renlelio.www.VelmeRaService
-        Dim d_req As New com.renlelio.www.ItemRequest
-        Dim d_res As New com.renlelio.www.ItemResponse
-        Dim ItemDescription As String
+        Dim velmeRaService As New com.renlelio.www.VelmeRaService
+        Dim itemRequest As New com.renlelio.www.ItemRequest
+        Dim itemResponse As New com.renlelio.www.ItemResponse
 
-        If WebServiceURL.Length > 0 Then d.Url = WebServiceURL
+        If WebServiceURL.Length > 0 Then velmeRaService.Url = WebServiceURL
 
-        d_req.ItemNumber = textboxDestinationItem.Text
-        d_req.Username = Username
-        d_req.Password = Password
+        itemRequest.ItemNumber = textboxDestinationItem.Text
+        itemRequest.Username = Username
+        itemRequest.Password = Password
         Try
-            d_res = d.GetItem(d_req)
-            If d_res.Success = False Then
+            itemResponse = velmeRaService.GetItem(itemRequest)
+            If itemResponse.Success = False Then
                 Beep()
-                MsgBox(d_res.ErrorDesc)
+                MsgBox(itemResponse.ErrorDesc)
                 textboxDestinationItem.Text = ""
                 textboxDestinationItem.Focus()
             Else
-                ItemDescription = d_res.ItemDescription
                 textboxQuantity.Enabled = True
                 textboxQuantity.Focus()
                 ' The quantity defaults to 1 and is selected, so typing replaces it.
@@ -110,29 +106,29 @@ Public Class ItemTransfer
 
     Private Sub buttonTransfer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles buttonTransfer.Click
 
-        Dim d As New com.renlelio.www.VelmeRaService
-        Dim d_req As New com.renlelio.www.ItemTransferRequest
-        Dim d_res As New com.renlelio.www.ItemTransferResponse
+        Dim velmeRaService As New com.renlelio.www.VelmeRaService
+        Dim transferRequest As New com.renlelio.www.ItemTransferRequest
+        Dim transferResponse As New com.renlelio.www.ItemTransferResponse
 
-        If WebServiceURL.Length > 0 Then d.Url = WebServiceURL
+        If WebServiceURL.Length > 0 Then velmeRaService.Url = WebServiceURL
 
         If Not IsNumeric(textboxQuantity.Text) Then
             MsgBox("Quantity Not Entered")
             textboxQuantity.Focus()
             Exit Sub
         End If
-        d_req.SourceItemNumber = textboxItemNumber.Text
-        d_req.DestinationItemNumber = textboxDestinationItem.Text
+        transferRequest.SourceItemNumber = textboxItemNumber.Text
+        transferRequest.DestinationItemNumber = textboxDestinationItem.Text
         ' CDbl runs before the Try; text that is not a number (for example "abc") was stopped
         ' above as "Quantity Not Entered", never reported as "Communication Error".
-        d_req.Quantity = CDbl(textboxQuantity.Text)
-        d_req.Username = Username
-        d_req.Password = Password
+        transferRequest.Quantity = CDbl(textboxQuantity.Text)
+        transferRequest.Username = Username
+        transferRequest.Password = Password
         Try
-            d_res = d.ItemTransfer(d_req)
-            If d_res.Success = False Then
+            transferResponse = velmeRaService.ItemTransfer(transferRequest)
+            If transferResponse.Success = False Then
                 Beep()
-                MsgBox(d_res.ErrorDesc)
+                MsgBox(transferResponse.ErrorDesc)
             Else
                 MsgBox("Transfer Complete")
             End If
