@@ -22,19 +22,15 @@ Public Class ItemToProject
 
         'Connect to Web Service
 
-        Dim axVelmeRaService As New com.renlelio.www.VelmeRaService
+        Dim velmeRaService As New com.renlelio.www.VelmeRaService
         Dim itemRequest As New com.renlelio.www.ItemRequest
         Dim itemResponse As New com.renlelio.www.ItemResponse
 
-        Dim description As String
-
-        'If not empty, explicit set URL of WebService if not set explicitly
-        Dim blnEmpty As Boolean
+        'Set the URL of the web service if one is stored
         ' WebServiceURL must not be Nothing, because reading Length on it throws outside the Try.
         ' An empty string keeps the proxy's default Url.
-        blnEmpty = (WebServiceURL.Length <= 0)
-        If Not blnEmpty Then
-            axVelmeRaService.Url = WebServiceURL
+        If WebServiceURL.Length > 0 Then
+            velmeRaService.Url = WebServiceURL
         End If
 
 
@@ -45,7 +41,7 @@ Public Class ItemToProject
 
         Try
             'Make Request
-            itemResponse = axVelmeRaService.GetItem(itemRequest)
+            itemResponse = velmeRaService.GetItem(itemRequest)
 
             'Examine Response and change focus
             If Not itemResponse.Success Then
@@ -55,7 +51,6 @@ Public Class ItemToProject
                 textboxItemNumber.Text = ""
                 textboxItemNumber.Focus()
             Else
-                description = itemResponse.ItemDescription
                 ' The project box is enabled only after the item is accepted, and Reset disables
                 ' it again. This keeps the order item, then project, then quantity.
                 textboxProject.Enabled = True
@@ -63,7 +58,7 @@ Public Class ItemToProject
                 textboxProject.Text = ""
             End If
 
-        Catch eRead As System.Exception
+        Catch ex As System.Exception
             ' Every exception gets this one message, and the fields and focus stay as they were.
             MsgBox("Communication Error")
         End Try
@@ -78,17 +73,13 @@ Public Class ItemToProject
 
         'Connect to Web Service
 
-        Dim axVelmeRaService As New com.renlelio.www.VelmeRaService
+        Dim velmeRaService As New com.renlelio.www.VelmeRaService
         Dim projectRequest As New com.renlelio.www.ProjectRequest
         Dim projectResponse As New com.renlelio.www.ProjectResponse
 
-        Dim description As String
-
-        'If not empty, explicit set URL of WebService if not set explicitly
-        Dim blnEmpty As Boolean
-        blnEmpty = (WebServiceURL.Length <= 0)
-        If Not blnEmpty Then
-            axVelmeRaService.Url = WebServiceURL
+        'Set the URL of the web service if one is stored
+        If WebServiceURL.Length > 0 Then
+            velmeRaService.Url = WebServiceURL
         End If
 
         'Set Request Properties 
@@ -98,7 +89,7 @@ Public Class ItemToProject
 
         Try
             'Make Request
-            projectResponse = axVelmeRaService.GetProject(projectRequest)
+            projectResponse = velmeRaService.GetProject(projectRequest)
 
             'Examine Response and change focus
             If Not projectResponse.Success Then
@@ -107,7 +98,6 @@ Public Class ItemToProject
                 textboxProject.Text = ""
                 textboxProject.Focus()
             Else
-                description = projectResponse.ProjectDescription
                 textboxQuantity.Enabled = True
                 ' The default of 1 is selected so that the first typed digit replaces it.
                 textboxQuantity.Text = "1"
@@ -115,7 +105,7 @@ Public Class ItemToProject
                 textboxQuantity.Focus()
             End If
 
-        Catch eRead As System.Exception
+        Catch ex As System.Exception
             MsgBox("Communication Error")
         End Try
 
@@ -146,15 +136,13 @@ Public Class ItemToProject
     Private Sub buttonTransfer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonTransfer.Click
 
         'Connect to Web Service
-        Dim axVelmeRaService As New com.renlelio.www.VelmeRaService
+        Dim velmeRaService As New com.renlelio.www.VelmeRaService
         Dim itemToProjectRequest As New com.renlelio.www.ItemToProjectRequest
         Dim itemToProjectResponse As New com.renlelio.www.ItemToProjectResponse
 
-        'If not empty, explicit set URL of WebService if not set explicitly
-        Dim blnEmpty As Boolean
-        blnEmpty = (WebServiceURL.Length <= 0)
-        If Not blnEmpty Then
-            axVelmeRaService.Url = WebServiceURL
+        'Set the URL of the web service if one is stored
+        If WebServiceURL.Length > 0 Then
+            velmeRaService.Url = WebServiceURL
         End If
 
         'Check if a numeric quantity has been entered.
@@ -174,7 +162,7 @@ Public Class ItemToProject
         itemToProjectRequest.Password = Password
         Try
             'Make Request
-            itemToProjectResponse = axVelmeRaService.ItemToProject(itemToProjectRequest)
+            itemToProjectResponse = velmeRaService.ItemToProject(itemToProjectRequest)
 
             'Examine Response 
             If Not itemToProjectResponse.Success Then
@@ -193,7 +181,7 @@ Public Class ItemToProject
             textboxProject.Enabled = False
             textboxQuantity.Enabled = False
 
-        Catch eRead As System.Exception
+        Catch ex As System.Exception
             MsgBox("Communication Error")
         End Try
 
