@@ -25,15 +25,14 @@ Public Class Inventory
 
         'Call the web service to check that the item number actually exists
 
-        Dim oItemDetails As New com.renlelio.www.VelmeRaService
+        Dim oWebService As New com.renlelio.www.VelmeRaService
         Dim myItemRequest As New com.renlelio.www.ItemRequest
         Dim myItemResponse As New com.renlelio.www.ItemResponse
-        Dim strDescription As String
 
         'Set the URL if we can find one
         If WebServiceURL.Length > 0 Then
             ' An empty URL keeps the service's default address.
-            oItemDetails.Url = WebServiceURL
+            oWebService.Url = WebServiceURL
         End If
 
         'Set the item
@@ -44,7 +43,7 @@ Public Class Inventory
         'call the web-service
 
         Try
-            myItemResponse = oItemDetails.GetItem(myItemRequest)
+            myItemResponse = oWebService.GetItem(myItemRequest)
 
             If myItemResponse.Success = False Then
                 Beep()
@@ -52,7 +51,6 @@ Public Class Inventory
                 textboxItemNumber.Text = ""
                 textboxItemNumber.Focus()
             Else
-                strDescription = myItemResponse.ItemDescription
                 ' CurrentCount is set only here, by a successful lookup of CurrentItem, and is the
                 ' base for an additive save of that item.
                 CurrentCount = myItemResponse.CurrentCount
