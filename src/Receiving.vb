@@ -93,9 +93,9 @@ Public Class Receiving
             receivingValidatePOResponse = velmeRaService.ReceivingValidatePO(receivingValidatePORequest)
             If (receivingValidatePOResponse.Success = False) Then
                 Beep()
-                labelVendor.Text = (receivingValidatePOResponse.ErrorDesc)
+                labelVendor.Text = receivingValidatePOResponse.ErrorDesc
             Else
-                labelVendor.Text = (receivingValidatePOResponse.VendorName)
+                labelVendor.Text = receivingValidatePOResponse.VendorName
                 textboxItemNumber.Enabled = True
                 textboxItemNumber.Text = ""
                 textboxItemNumber.Focus()

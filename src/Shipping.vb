@@ -193,7 +193,6 @@ Public Class Shipping
         Dim proxy As New VelmeRaService
         Dim req As New ShippingValidateItemRequest
         Dim resp As New ShippingValidateItemResponse
-        Dim linenumber As String
 
         '****Set the url of the web service on the server
         If WebServiceURL.Length > 0 Then
@@ -213,9 +212,8 @@ Public Class Shipping
                 MsgBox(resp.ErrorDesc)
             Else
                 '****Add item to shipment list
-                linenumber = resp.LineNumber
                 ShipCount = ShipCount + 1
-                ShipLines(ShipCount) = linenumber
+                ShipLines(ShipCount) = resp.LineNumber
                 ShipItems(ShipCount) = textboxItemNumber.Text
                 ' The quantity is stored as the raw text of the box. The service does not check it
                 ' here.
